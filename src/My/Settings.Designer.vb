@@ -39,6 +39,16 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://webserver.example/webservices/SPC/Consulta.asmx")> _
+        Public ReadOnly Property ConsultaSPC_br_com_cdlpoa_webserver_Consulta() As String
+            Get
+                Return CType(Me("ConsultaSPC_br_com_cdlpoa_webserver_Consulta"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
