@@ -1,0 +1,146 @@
+Imports FirebirdSql.Data.FirebirdClient
+
+''' <summary>
+''' Runs the tests on this STA thread and closes with "N passed, N failed". Each test gets a folder
+''' of its own, laid out by the start command's own "preparar" (a fresh SPC.FDB made from SPC.sql
+''' and the stand-in browser), and runs there. A modal window that a path opens, a MessageBox among
+''' them, is answered by the next action queued with Responder.
+''' </summary>
+Module Testes
+    Private aprovados, reprovados As Integer
+    Private ReadOnly respostas As New Queue(Of Action(Of Form))
+    Private ReadOnly vistos As New List(Of Form)
+    Private ReadOnly erros As New List(Of String)
+    Private WithEvents Relogio As New Timer With {.Interval = 100}
+    Private ReadOnly origem As String = Environment.CurrentDirectory
+    Friend Pasta As String
+
+    <STAThread()> Sub Main()
+        Relogio.Start()
+        Executar("início: CPF, sem chave, modo demonstração e página do fornecedor", AddressOf TestesPrograma.InicioSemChave)
+        Executar("início: CNPJ, chave errada mantém a demonstração", AddressOf TestesPrograma.InicioChaveErrada)
+        Executar("configurar: mostra, grava e o rótulo acompanha", AddressOf TestesPrograma.Configurar)
+        Executar("configurar: conta de teste TESTE/SAVANA", AddressOf TestesPrograma.ConfigurarContaTeste)
+        Executar("registrar: a chave digitada fica na tabela serial", AddressOf TestesPrograma.Registrar)
+        Executar("sobre: título e versão do assembly", AddressOf TestesPrograma.Sobre)
+        Executar("consulta: documento vazio não consulta", AddressOf TestesPrograma.ConsultaSemDocumento)
+        Executar("fechar: fecha a conexão e a janela", AddressOf TestesPrograma.Fechar)
+        Console.WriteLine(aprovados & " passed, " & reprovados & " failed")
+        Environment.Exit(If(reprovados = 0, 0, 1))
+    End Sub
+
+    Private Sub Executar(ByVal nome As String, ByVal teste As Action)
+        respostas.Clear()
+        erros.Clear()
+        Try
+            Pasta = Path.Combine(Path.GetTempPath(), "consultaspc-testes", CStr(Process.GetCurrentProcess.Id), CStr(aprovados + reprovados))
+            Dim preparar As Process = Process.Start(New ProcessStartInfo("bash", """" & Environment.GetEnvironmentVariable("PREPARAR") & """ preparar """ & Pasta & """ """ & origem & """") With {.UseShellExecute = False})
+            preparar.WaitForExit()
+            Environment.CurrentDirectory = Pasta
+            teste()
+            If respostas.Count > 0 Then erros.Add(respostas.Count & " janela(s) esperada(s) não apareceram")
+        Catch ex As Exception
+            erros.Add(ex.GetType.Name & ": " & ex.Message)
+        End Try
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse.ToList
+            f.Close()
+        Next
+        Application.DoEvents()
+        If erros.Count = 0 Then
+            aprovados += 1
+            Console.WriteLine("ok    " & nome)
+        Else
+            reprovados += 1
+            Console.WriteLine("FALHA " & nome & ": " & String.Join("; ", erros))
+        End If
+    End Sub
+
+    ''' <summary>Queues the answers to the next modal windows, in the order they open.</summary>
+    Sub Responder(ByVal ParamArray acoes() As Action(Of Form))
+        For Each acao In acoes
+            respostas.Enqueue(acao)
+        Next
+    End Sub
+
+    Private Sub Relogio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Relogio.Tick
+        If respostas.Count = 0 Then Exit Sub
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse.ToList
+            If f.Modal AndAlso f.Visible AndAlso Not vistos.Contains(f) Then
+                vistos.Add(f)
+                Dim acao As Action(Of Form) = respostas.Dequeue()
+                f.BeginInvoke(New Action(Sub()
+                                             Try
+                                                 acao(f)
+                                             Catch ex As Exception
+                                                 erros.Add(f.Text & ": " & ex.Message)
+                                                 f.Close()
+                                             End Try
+                                         End Sub))
+                Exit Sub
+            End If
+        Next
+    End Sub
+
+    ''' <summary>An answer to a MessageBox: its text must hold the words given; OK closes it.</summary>
+    Function Mensagem(ByVal trecho As String) As Action(Of Form)
+        Return Sub(f As Form)
+                   Igual(True, TextoDaMensagem(f).Contains(trecho), "mensagem """ & TextoDaMensagem(f) & """ contém """ & trecho & """")
+                   f.Close()
+               End Sub
+    End Function
+
+    ''' <summary>The text of Mono's MessageBox window, kept in its field msgbox_text.</summary>
+    Function TextoDaMensagem(ByVal f As Form) As String
+        Dim campo = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        If campo Is Nothing Then Return "(" & f.Text & " não é uma mensagem)"
+        Return CStr(campo.GetValue(f))
+    End Function
+
+    ''' <summary>Lets the program run until the condition holds; fails after 20 seconds.</summary>
+    Sub Esperar(ByVal condicao As Func(Of Boolean), ByVal oQue As String)
+        Dim limite As Date = Now.AddSeconds(20)
+        Do Until condicao()
+            If Now > limite Then Throw New TimeoutException("esperou em vão: " & oQue)
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>Opens the main window as My.Application does, and waits for Shown's answers.</summary>
+    Function AbrirPrincipal() As FormSPC
+        Dim frm As FormSPC = My.Forms.FormSPC
+        frm.Show()
+        Esperar(Function() respostas.Count = 0, "as janelas do início")
+        Return frm
+    End Function
+
+    Sub Igual(ByVal esperado As Object, ByVal obtido As Object, ByVal oQue As String)
+        If Not Object.Equals(esperado, obtido) Then
+            Throw New Exception(oQue & ": esperado <" & CStr(esperado) & ">, obtido <" & CStr(obtido) & ">")
+        End If
+    End Sub
+
+    ''' <summary>Runs SQL on this test's SPC.FDB with values as parameters @p0, @p1...; returns the
+    ''' first row of a query.</summary>
+    Function Banco(ByVal sql As String, ByVal ParamArray valores() As Object) As Object()
+        Using conexao As New FbConnection("ServerType=1;User=SYSDBA;Password=masterkey;Pooling=false;DataBase=" & Path.Combine(Pasta, "SPC.FDB"))
+            conexao.Open()
+            Using comando As New FbCommand(sql, conexao)
+                For i As Integer = 0 To valores.Length - 1
+                    comando.Parameters.AddWithValue("@p" & i, valores(i))
+                Next
+                Using leitor = comando.ExecuteReader()
+                    If Not leitor.Read() Then Return Nothing
+                    Dim linha(leitor.FieldCount - 1) As Object
+                    leitor.GetValues(linha)
+                    Return linha
+                End Using
+            End Using
+        End Using
+    End Function
+
+    Function Navegador() As String
+        Dim registro As String = Path.Combine(Pasta, "navegador.log")
+        Return If(File.Exists(registro), File.ReadAllText(registro), "")
+    End Function
+End Module
