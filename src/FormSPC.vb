@@ -133,11 +133,10 @@ Public Class FormSPC
                 CodigoAssociado = CInt(dadoentrada.Item(5).ToString)
                 CodigoProduto = CInt(dadoentrada.Item(6).ToString)
                 TipoPessoa = CInt(dadoentrada.Item(7).ToString)
-                ' CBool accepts "True"/"False" or numeric text, such as "0" or "1". Any other text
-                ' throws.
-                MensagemCredito = CBool(dadoentrada.Item(8).ToString)
-                MensagemChequeNacional = CBool(dadoentrada.Item(9).ToString)
-                MensagemTelefoneNacional = CBool(dadoentrada.Item(10).ToString)
+                ' FormConfig stores these as SelectedIndex + 1: 1 is Sim, 2 is Não.
+                MensagemCredito = (dadoentrada.Item(8).ToString = "1")
+                MensagemChequeNacional = (dadoentrada.Item(9).ToString = "1")
+                MensagemTelefoneNacional = (dadoentrada.Item(10).ToString = "1")
                 UrlWebService = dadoentrada.Item(11).ToString
 
                 '------------ Transformação de valores

@@ -25,6 +25,17 @@ Module Testes
         Executar("sobre: título e versão do assembly", AddressOf TestesPrograma.Sobre)
         Executar("consulta: documento vazio não consulta", AddressOf TestesPrograma.ConsultaSemDocumento)
         Executar("fechar: fecha a conexão e a janela", AddressOf TestesPrograma.Fechar)
+        Executar("consulta: documento, nome e os sete estados", AddressOf TestesConsulta.ConsultaCompleta)
+        Executar("consulta: Nada Consta, e Indisponível no que não se pediu", AddressOf TestesConsulta.ConsultaNadaConstaIndisponivel)
+        Executar("consulta: CNPJ sem os dados pessoais", AddressOf TestesConsulta.ConsultaCnpj)
+        Executar("consulta: falha na chamada", AddressOf TestesConsulta.ConsultaFalha)
+        Executar("F2: crédito local", AddressOf TestesConsulta.F2CreditoLocal)
+        Executar("F3: cheque local", AddressOf TestesConsulta.F3ChequeLocal)
+        Executar("F4: crédito nacional", AddressOf TestesConsulta.F4CreditoNacional)
+        Executar("F5: cheque nacional", AddressOf TestesConsulta.F5ChequeNacional)
+        Executar("F6: perda de documentos", AddressOf TestesConsulta.F6PerdaDocumentos)
+        Executar("F7: telefone", AddressOf TestesConsulta.F7Telefone)
+        Executar("F8: mensagens do servidor para uma senha errada", AddressOf TestesConsulta.F8Mensagens)
         Console.WriteLine(aprovados & " passed, " & reprovados & " failed")
         Environment.Exit(If(reprovados = 0, 0, 1))
     End Sub
@@ -45,6 +56,10 @@ Module Testes
         For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse.ToList
             f.Close()
         Next
+        ' The program leaves the dialogs it shows undisposed; Mono's finalizer fails on them.
+        For Each f As Form In vistos
+            f.Dispose()
+        Next
         Application.DoEvents()
         If erros.Count = 0 Then
             aprovados += 1
@@ -63,11 +78,11 @@ Module Testes
     End Sub
 
     Private Sub Relogio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Relogio.Tick
-        If respostas.Count = 0 Then Exit Sub
         For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse.ToList
             If f.Modal AndAlso f.Visible AndAlso Not vistos.Contains(f) Then
                 vistos.Add(f)
-                Dim acao As Action(Of Form) = respostas.Dequeue()
+                Dim acao As Action(Of Form) = Sub(janela As Form) Throw New Exception("janela inesperada: " & TextoDaMensagem(janela))
+                If respostas.Count > 0 Then acao = respostas.Dequeue()
                 f.BeginInvoke(New Action(Sub()
                                              Try
                                                  acao(f)
@@ -113,6 +128,11 @@ Module Testes
         Esperar(Function() respostas.Count = 0, "as janelas do início")
         Return frm
     End Function
+
+    ''' <summary>Presses a key on a control, as the keyboard does through its KeyDown event.</summary>
+    Sub Tecla(ByVal controle As Control, ByVal tecla As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(controle, New Object() {New KeyEventArgs(tecla)})
+    End Sub
 
     Sub Igual(ByVal esperado As Object, ByVal obtido As Object, ByVal oQue As String)
         If Not Object.Equals(esperado, obtido) Then
