@@ -19,8 +19,8 @@ Partial Class FormSPC
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim ListViewGroup1 As System.Windows.Forms.ListViewGroup = New System.Windows.Forms.ListViewGroup(".: Dados Gerais", System.Windows.Forms.HorizontalAlignment.Left)
-        Dim ListViewGroup2 As System.Windows.Forms.ListViewGroup = New System.Windows.Forms.ListViewGroup(".: Consulta SPC", System.Windows.Forms.HorizontalAlignment.Left)
+        Me.ListViewGroup1 = New System.Windows.Forms.ListViewGroup(".: Dados Gerais", System.Windows.Forms.HorizontalAlignment.Left)
+        Me.ListViewGroup2 = New System.Windows.Forms.ListViewGroup(".: Consulta SPC", System.Windows.Forms.HorizontalAlignment.Left)
         Dim ListViewItem1 As System.Windows.Forms.ListViewItem = New System.Windows.Forms.ListViewItem("")
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormSPC))
         Me.Panel1 = New System.Windows.Forms.Panel

@@ -56,6 +56,8 @@ Module TestesConsulta
             Igual(True, texto.Contains(linha), "linha """ & linha & """")
         Next
         Igual("Consta e Tem mais Registros|Consta|Consta|Consta|Disponível|Disponível|Disponível", Estados(frm), "estados")
+        Igual(".: Dados Gerais", frm.ListView1.Items(0).Group.Header, "grupo do documento")
+        Igual(".: Consulta SPC", frm.ListView1.Items(frm.ListView1.Items.Count - 1).Group.Header, "grupo dos estados")
         Igual(1, CInt(Banco("SELECT NCONSULTAS FROM configure")(0)), "consultas contadas")
     End Sub
 
