@@ -556,8 +556,9 @@ Public Class FormSPC
             ' A relative path, resolved against the process's current directory.
             strCaminho = "SPC.FDB"
             ' ServerType=1 selects the Firebird embedded server, which opens the file in-process
-            ' instead of through a database server.
-            strConexao = "ServerType=1;User=SYSDBA;Password=masterkey;DataBase=" + strCaminho & ";Dialect=3"
+            ' instead of through a database server. Pooling=false: the form keeps one connection,
+            ' and under Mono the provider's pool hangs the program's exit once Fechar closes it.
+            strConexao = "ServerType=1;User=SYSDBA;Password=masterkey;DataBase=" + strCaminho & ";Dialect=3;Pooling=false"
             conexao = New FbConnection(strConexao)
             conexao.Open()
 

@@ -107,8 +107,5 @@ Module TestesPrograma
         frm.Button2.PerformClick()
         Igual(ConnectionState.Closed, conexao.State, "conexão")
         Igual(True, frm.IsDisposed, "janela fechada")
-        ' The connection string names SPC.FDB by a relative path: left in the pool, this test's
-        ' database would be handed to the next test's folder.
-        FirebirdSql.Data.FirebirdClient.FbConnection.ClearPool(conexao)
     End Sub
 End Module
