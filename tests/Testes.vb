@@ -60,6 +60,7 @@ Module Testes
         For Each f As Form In vistos
             f.Dispose()
         Next
+        vistos.Clear()
         Application.DoEvents()
         If erros.Count = 0 Then
             aprovados += 1
@@ -121,8 +122,10 @@ Module Testes
         Loop
     End Sub
 
-    ''' <summary>Opens the main window as My.Application does, and waits for Shown's answers.</summary>
+    ''' <summary>Opens the main window as My.Application does; every test starts in demo mode, so
+    ''' Shown's demo message is answered, and the answers queued before are awaited.</summary>
     Function AbrirPrincipal() As FormSPC
+        Responder(Mensagem("DEFINA AS CONFIGURAÇÕES DO SISTEMA"))
         Dim frm As FormSPC = My.Forms.FormSPC
         frm.Show()
         Esperar(Function() respostas.Count = 0, "as janelas do início")

@@ -14,7 +14,6 @@ Module TestesConsulta
                        Optional ByVal url As String = Nothing, Optional ByVal resposta As Action(Of Form) = Nothing) As FormSPC
         Banco("UPDATE configure SET CODIGO_LORMETO = @p0, CODIGO_ASSOCIADO = @p1, CODIGO_FILIAL = @p2, USUARIO = @p3, SENHA = @p4, OCORRENCIA = @p5, OPERACAO = @p6, TIPO_DOCUMENTO = @p7, CONS_CREDITO_NACIONAL = @p8, CONS_CHEQUE_NACIONAL = @p9, CONS_BANRISUL = @p10, URL_WEBSERVICE = @p11",
               "1", "2", "3", "TESTE", senha, ocorrencia, 1, If(documento.Length > 11, 2, 1), creditoNacional, 1, 2, If(url, Environment.GetEnvironmentVariable("SPC_URL")))
-        Responder(Mensagem("DEFINA AS CONFIGURAÇÕES DO SISTEMA"))
         Dim frm As FormSPC = AbrirPrincipal()
         frm.TB_Cpf.Text = documento
         frm.TB_DDD.Text = "51"

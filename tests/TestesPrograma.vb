@@ -3,10 +3,7 @@
 ''' My.Application makes it.
 ''' </summary>
 Module TestesPrograma
-    Const AvisoDemonstracao As String = "DEFINA AS CONFIGURAÇÕES DO SISTEMA"
-
     Sub InicioSemChave()
-        Responder(Mensagem(AvisoDemonstracao))
         Dim frm As FormSPC = AbrirPrincipal()
         Igual("CPF:", frm.LB_TipoDoc.Text, "rótulo")
         Igual("000,000,000-00", frm.TB_Cpf.Mask, "máscara")
@@ -17,7 +14,6 @@ Module TestesPrograma
     Sub InicioChaveErrada()
         Banco("UPDATE configure SET TIPO_DOCUMENTO = @p0, NCONSULTAS = @p1", 2, 5)
         Banco("INSERT INTO serial (chave) VALUES (@p0)", "CHAVE-ERRADA")
-        Responder(Mensagem(AvisoDemonstracao))
         Dim frm As FormSPC = AbrirPrincipal()
         Igual("CNPJ:", frm.LB_TipoDoc.Text, "rótulo")
         Igual("000,000,00,0000/00", frm.TB_Cpf.Mask, "máscara")
@@ -29,7 +25,6 @@ Module TestesPrograma
     Sub Configurar()
         Banco("UPDATE configure SET CODIGO_LORMETO = @p0, CODIGO_ASSOCIADO = @p1, CODIGO_FILIAL = @p2, USUARIO = @p3, SENHA = @p4, OCORRENCIA = @p5, OPERACAO = @p6, URL_WEBSERVICE = @p7",
               "10", "20", "30", "maria", "segredo", 3, 2, "http://127.0.0.1:1/spc")
-        Responder(Mensagem(AvisoDemonstracao))
         Dim frm As FormSPC = AbrirPrincipal()
         Responder(Sub(f As Form)
                       Dim config As FormConfig = CType(f, FormConfig)
@@ -47,7 +42,6 @@ Module TestesPrograma
     End Sub
 
     Sub ConfigurarContaTeste()
-        Responder(Mensagem(AvisoDemonstracao))
         Dim frm As FormSPC = AbrirPrincipal()
         Responder(Sub(f As Form)
                       Dim config As FormConfig = CType(f, FormConfig)
@@ -66,7 +60,6 @@ Module TestesPrograma
     End Sub
 
     Sub Registrar()
-        Responder(Mensagem(AvisoDemonstracao))
         Dim frm As FormSPC = AbrirPrincipal()
         Responder(Sub(f As Form)
                       Dim registro As FormRegistrar = CType(f, FormRegistrar)
@@ -79,7 +72,6 @@ Module TestesPrograma
     End Sub
 
     Sub Sobre()
-        Responder(Mensagem(AvisoDemonstracao))
         Dim frm As FormSPC = AbrirPrincipal()
         Dim assembly = GetType(FormSobre).Assembly
         Dim titulo As String = CType(Attribute.GetCustomAttribute(assembly, GetType(Reflection.AssemblyTitleAttribute)), Reflection.AssemblyTitleAttribute).Title
@@ -93,7 +85,6 @@ Module TestesPrograma
     End Sub
 
     Sub ConsultaSemDocumento()
-        Responder(Mensagem(AvisoDemonstracao))
         Dim frm As FormSPC = AbrirPrincipal()
         Responder(Mensagem("Preencha o campo CPF/CNPJ para consulta."))
         frm.BT_Consulta.PerformClick()
@@ -101,7 +92,6 @@ Module TestesPrograma
     End Sub
 
     Sub Fechar()
-        Responder(Mensagem(AvisoDemonstracao))
         Dim frm As FormSPC = AbrirPrincipal()
         Dim conexao = frm.getConexao
         frm.Button2.PerformClick()
