@@ -3,7 +3,7 @@ Imports FirebirdSql.Data.FirebirdClient
 ''' <summary>
 ''' Runs the tests on this STA thread and closes with "N passed, N failed". Each test gets a folder
 ''' of its own, laid out by the start command's own "preparar" (a fresh SPC.FDB made from SPC.sql
-''' and the stand-in browser), and runs there. A modal window that a path opens, a MessageBox among
+''' and the stand-in browser), and runs there with its folder navegador first on PATH. A modal window that a path opens, a MessageBox among
 ''' them, is answered by the next action queued with Responder.
 ''' </summary>
 Module Testes
@@ -13,6 +13,7 @@ Module Testes
     Private ReadOnly erros As New List(Of String)
     Private WithEvents Relogio As New Timer With {.Interval = 100}
     Private ReadOnly origem As String = Environment.CurrentDirectory
+    Private ReadOnly caminhos As String = Environment.GetEnvironmentVariable("PATH")
     Friend Pasta As String
 
     <STAThread()> Sub Main()
@@ -23,6 +24,7 @@ Module Testes
         Executar("configurar: conta de teste TESTE/SAVANA", AddressOf TestesPrograma.ConfigurarContaTeste)
         Executar("registrar: a chave digitada fica na tabela serial", AddressOf TestesPrograma.Registrar)
         Executar("sobre: título e versão do assembly", AddressOf TestesPrograma.Sobre)
+        Executar("banner: a página do banner abre e o programa segue", AddressOf TestesPrograma.Banner)
         Executar("consulta: documento vazio não consulta", AddressOf TestesPrograma.ConsultaSemDocumento)
         Executar("fechar: fecha a conexão e a janela", AddressOf TestesPrograma.Fechar)
         Executar("consulta: documento, nome e os sete estados", AddressOf TestesConsulta.ConsultaCompleta)
@@ -48,6 +50,7 @@ Module Testes
             Dim preparar As Process = Process.Start(New ProcessStartInfo("bash", """" & Environment.GetEnvironmentVariable("PREPARAR") & """ preparar """ & Pasta & """ """ & origem & """") With {.UseShellExecute = False})
             preparar.WaitForExit()
             Environment.CurrentDirectory = Pasta
+            Environment.SetEnvironmentVariable("PATH", Path.Combine(Pasta, "navegador") & ":" & caminhos)
             teste()
             If respostas.Count > 0 Then erros.Add(respostas.Count & " janela(s) esperada(s) não apareceram")
         Catch ex As Exception

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The start, Configurar, Registrar, Sobre and Fechar jobs, through FormSPC's default instance as
+''' The start, banner, Configurar, Registrar, Sobre and Fechar jobs, through FormSPC's default instance as
 ''' My.Application makes it.
 ''' </summary>
 Module TestesPrograma
@@ -82,6 +82,14 @@ Module TestesPrograma
                       sobre.Fechar.PerformClick()
                   End Sub)
         frm.SobreToolStripMenuItem.PerformClick()
+    End Sub
+
+    Sub Banner()
+        Dim frm As FormSPC = AbrirPrincipal()
+        Esperar(Function() Navegador() <> "", "a página do fornecedor")
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frm.PictureBox2, New Object() {EventArgs.Empty})
+        Esperar(Function() Navegador() = "http://www.softhouse.example" & vbLf & "http://www.softhouse.example/pontofacil/pontofacil.html" & vbLf, "a página do banner")
+        Igual(True, frm.Visible, "janela principal aberta")
     End Sub
 
     Sub ConsultaSemDocumento()
