@@ -135,9 +135,15 @@ Module Testes
         Return frm
     End Function
 
+    ''' <summary>Raises a control's event through its protected On method (OnClick, OnKeyDown...), as
+    ''' the mouse or keyboard does.</summary>
+    Sub Evento(ByVal controle As Control, ByVal metodo As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(metodo, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(controle, New Object() {e})
+    End Sub
+
     ''' <summary>Presses a key on a control, as the keyboard does through its KeyDown event.</summary>
     Sub Tecla(ByVal controle As Control, ByVal tecla As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(controle, New Object() {New KeyEventArgs(tecla)})
+        Evento(controle, "OnKeyDown", New KeyEventArgs(tecla))
     End Sub
 
     Sub Igual(ByVal esperado As Object, ByVal obtido As Object, ByVal oQue As String)

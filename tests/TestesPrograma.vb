@@ -87,7 +87,7 @@ Module TestesPrograma
     Sub Banner()
         Dim frm As FormSPC = AbrirPrincipal()
         Esperar(Function() Navegador() <> "", "a página do fornecedor")
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frm.PictureBox2, New Object() {EventArgs.Empty})
+        Evento(frm.PictureBox2, "OnClick", EventArgs.Empty)
         Esperar(Function() Navegador() = "http://www.softhouse.example" & vbLf & "http://www.softhouse.example/pontofacil/pontofacil.html" & vbLf, "a página do banner")
         Igual(True, frm.Visible, "janela principal aberta")
     End Sub
