@@ -27,7 +27,7 @@ Public Class FormConfig
     Private Sub Dialog1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim sql As String
         Dim da As FbDataAdapter
-        Dim dr As FbDataReader
+        Dim dr As FbDataReader = Nothing
 
         ' Columns are read by position 0 to 11, so the table's column order must match the order
         ' of fields in the UPDATE.
@@ -65,10 +65,10 @@ Public Class FormConfig
                 VerificaConsultaTeste()
             End If
 
-            dr.Close()
         Catch ex As Exception
             MessageBox.Show("Erro ao fazer leitura dos dados: " & ex.Message, "Atenção", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If Not IsNothing(dr) Then dr.Close()
         End Try
     End Sub
 

@@ -55,6 +55,7 @@ Public Class FormSPC
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Consulta.Click
         Dim proxy As New WS.Consulta()
+        Dim dadoentrada As FbDataReader = Nothing
         Try
             Dim TipoConsultante As String
             Dim CodigoFilial As Integer
@@ -78,7 +79,6 @@ Public Class FormSPC
             Dim UrlWebService As String
             Dim strSQL As String
             Dim command As FbDataAdapter
-            Dim dadoentrada As FbDataReader
 
             Dim strSQLupdate As String
             Dim commandupdate As FbDataAdapter
@@ -450,7 +450,6 @@ Public Class FormSPC
             End If
 
             TL_Carregando.Text = ""
-            dadoentrada.Close()
 
 
         Catch ex As Exception
@@ -458,6 +457,8 @@ Public Class FormSPC
             MessageBox.Show("Falha ao realizar a consulta SPC." & vbNewLine & _
                             vbNewLine & ex.Message, "Atenção", _
                             MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Finally
+            If Not IsNothing(dadoentrada) Then dadoentrada.Close()
         End Try
     End Sub 'Consulta
 

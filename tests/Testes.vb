@@ -21,6 +21,7 @@ Module Testes
         Executar("início: CPF, sem chave, modo demonstração e página do fornecedor", AddressOf TestesPrograma.InicioSemChave)
         Executar("início: CNPJ, chave errada mantém a demonstração", AddressOf TestesPrograma.InicioChaveErrada)
         Executar("configurar: mostra, grava e o rótulo acompanha", AddressOf TestesPrograma.Configurar)
+        Executar("configurar: código gravado em branco avisa e não deixa o cursor aberto", AddressOf TestesPrograma.ConfigurarCodigoEmBranco)
         Executar("configurar: conta de teste TESTE/SAVANA", AddressOf TestesPrograma.ConfigurarContaTeste)
         Executar("registrar: a chave digitada fica na tabela serial", AddressOf TestesPrograma.Registrar)
         Executar("sobre: título e versão do assembly", AddressOf TestesPrograma.Sobre)
@@ -169,6 +170,11 @@ Module Testes
                 End Using
             End Using
         End Using
+    End Function
+
+    ''' <summary>The program's statements still open on this test's SPC.FDB: readers not closed.</summary>
+    Function CursoresAbertos() As Integer
+        Return CInt(Banco("SELECT COUNT(*) FROM MON$STATEMENTS WHERE MON$ATTACHMENT_ID <> CURRENT_CONNECTION AND MON$STATE <> 0")(0))
     End Function
 
     Function Navegador() As String

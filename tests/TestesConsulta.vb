@@ -79,6 +79,7 @@ Module TestesConsulta
     Sub ConsultaFalha()
         Consultar(Maria, url:="http://127.0.0.1:9/", resposta:=Mensagem("Falha ao realizar a consulta SPC."))
         Igual(1, CInt(Banco("SELECT NCONSULTAS FROM configure")(0)), "consultas contadas")
+        Igual(0, CursoresAbertos(), "cursores abertos")
     End Sub
 
     Sub F2CreditoLocal()

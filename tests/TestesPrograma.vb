@@ -41,6 +41,14 @@ Module TestesPrograma
         Igual("CNPJ:", frm.LB_TipoDoc.Text, "rótulo da janela principal")
     End Sub
 
+    Sub ConfigurarCodigoEmBranco()
+        Banco("UPDATE configure SET OPERACAO = NULL")
+        Dim frm As FormSPC = AbrirPrincipal()
+        Responder(Mensagem("Erro ao fazer leitura dos dados"), Sub(f As Form) CType(f, FormConfig).Fechar.PerformClick())
+        frm.Button3.PerformClick()
+        Igual(0, CursoresAbertos(), "cursores abertos")
+    End Sub
+
     Sub ConfigurarContaTeste()
         Dim frm As FormSPC = AbrirPrincipal()
         Responder(Sub(f As Form)
