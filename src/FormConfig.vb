@@ -24,7 +24,7 @@ Public Class FormConfig
         Me.Close()
     End Sub
 
-    Private Sub Dialog1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormConfig_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim sql As String
         Dim da As FbDataAdapter
         Dim dr As FbDataReader = Nothing

@@ -53,7 +53,7 @@ Public Class FormSPC
     ''' Runs one query. Every setting comes from the first configure row, read by column position 0
     ''' to 12, so reordering that table's columns shifts every value below.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Consulta.Click
+    Private Sub BT_Consulta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Consulta.Click
         Dim proxy As New WS.Consulta()
         Dim dadoentrada As FbDataReader = Nothing
         Try
@@ -551,7 +551,7 @@ Public Class FormSPC
     ''' <summary>
     ''' demo is set True before anything else, so it stays True if the database cannot be opened.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormSPC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             demo = True
             ' A relative path, resolved against the process's current directory.
