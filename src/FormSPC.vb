@@ -484,8 +484,7 @@ Public Class FormSPC
                 Dim frm As New FormConsulta
                 ' SPCLocal and Credito are non-Nothing here, because the status becomes "Consta"
                 ' only when both exist.
-                Dim SPCLocalCredito As WS.CreditoSPCLocal = Me.resposta.SPCLocal.Credito
-                frm.ConsultaLocalCredito(SPCLocalCredito)
+                frm.ConsultaLocalCredito(Me.resposta.SPCLocal.Credito)
                 frm.ShowDialog()
             Else
                 MessageBox.Show("Nenhuma informção para consultar.", "Atenção", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -493,8 +492,7 @@ Public Class FormSPC
         ElseIf e.KeyCode = Keys.F3 Then
             If Me.StatusSPCLocalCheque = "Consta" Or Me.StatusSPCLocalCheque = "Consta e Tem mais Registros" Then
                 Dim frm As New FormConsulta
-                Dim SPCLocalCheque As WS.ChequeSPCLocal = Me.resposta.SPCLocal.Cheque
-                frm.ConsultaLocalCheque(SPCLocalCheque)
+                frm.ConsultaLocalCheque(Me.resposta.SPCLocal.Cheque)
                 frm.ShowDialog()
             Else
                 MessageBox.Show("Nenhuma informção para consultar.", "Atenção", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -502,8 +500,7 @@ Public Class FormSPC
         ElseIf e.KeyCode = Keys.F4 Then
             If Me.StatusSPCNacionalCredito = "Consta" Or Me.StatusSPCNacionalCredito = "Consta e Tem mais Registros" Then
                 Dim frm As New FormConsulta
-                Dim SPCNacionalCredito As WS.CreditoSPCNacional = Me.resposta.SPCNacional.Credito
-                frm.ConsultaNacionalCredito(SPCNacionalCredito)
+                frm.ConsultaNacionalCredito(Me.resposta.SPCNacional.Credito)
                 frm.ShowDialog()
             Else
                 MessageBox.Show("Nenhuma informção para consultar.", "Atenção", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -511,8 +508,7 @@ Public Class FormSPC
         ElseIf e.KeyCode = Keys.F5 Then
             If Me.StatusSPCNacionalCheque = "Consta" Or Me.StatusSPCNacionalCheque = "Consta e Tem mais Registros" Then
                 Dim frm As New FormConsulta
-                Dim SPCNacionalCheque As WS.ChequeSPCNacional = Me.resposta.SPCNacional.Cheque
-                frm.ConsultaNacionalCheque(SPCNacionalCheque)
+                frm.ConsultaNacionalCheque(Me.resposta.SPCNacional.Cheque)
                 frm.ShowDialog()
             Else
                 MessageBox.Show("Nenhuma informção para consultar.", "Atenção", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -522,8 +518,7 @@ Public Class FormSPC
             ' read below exists.
             If Me.StatusDocPerdidos = "Disponível" Then
                 Dim frm As New FormConsulta
-                Dim DocPerdido As WS.PerdaDocumento() = Me.resposta.SPCLocal.PerdasDocumento
-                frm.ConsultaPerdaDocumentos(DocPerdido)
+                frm.ConsultaPerdaDocumentos(Me.resposta.SPCLocal.PerdasDocumento)
                 frm.ShowDialog()
             Else
                 MessageBox.Show("Nenhuma informção para consultar.", "Atenção", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -533,8 +528,7 @@ Public Class FormSPC
                 Dim frm As New FormConsulta
                 ' Reached only when ConfirmacaoTelefone was non-Nothing, which also implies
                 ' SPCNacional and Cheque exist.
-                Dim dadoTelefone As WS.DadoRelacionadoTelefoneConsultadoChequeNacional() = Me.resposta.SPCNacional.Cheque.ConfirmacaoTelefone
-                frm.ConsultaTelefone(dadoTelefone)
+                frm.ConsultaTelefone(Me.resposta.SPCNacional.Cheque.ConfirmacaoTelefone)
                 frm.ShowDialog()
             Else
                 MessageBox.Show("Nenhuma informção para consultar.", "Atenção", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -542,8 +536,7 @@ Public Class FormSPC
         ElseIf e.KeyCode = Keys.F8 Then
             ' Opens with no status check. resposta is Nothing if no query has returned yet.
             Dim frm As New FormConsulta
-            Dim resposta As WS.Resposta = Me.resposta
-            frm.ConsultaMensagens(resposta)
+            frm.ConsultaMensagens(Me.resposta)
             frm.ShowDialog()
         End If
     End Sub 'Pressionar teclas F's
@@ -680,7 +673,7 @@ Public Class FormSPC
 
 
     Private Sub SobreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SobreToolStripMenuItem.Click
-        '_____________________ Chamada do Menuu
+        '_____________________ Chamada do Menu
         Dim frm As New FormSobre
         frm.ShowDialog()
     End Sub
