@@ -1,5 +1,5 @@
 ''' <summary>
-''' The Consulta job and the F2 to F8 details, against the stand-in SPC server that the test command
+''' The query and the F2 to F8 details, against the stand-in SPC server that the test command
 ''' starts (SPC_URL) and its registry, stubs/ServidorSPC/Cadastro.xml.
 ''' </summary>
 Module TestesConsulta

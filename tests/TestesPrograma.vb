@@ -1,5 +1,5 @@
 ''' <summary>
-''' The start, banner, Configurar, Registrar, Sobre and Fechar jobs, through FormSPC's default instance as
+''' The start, banner, Configurar, Registrar, Sobre and Fechar, through FormSPC's default instance as
 ''' My.Application makes it.
 ''' </summary>
 Module TestesPrograma
